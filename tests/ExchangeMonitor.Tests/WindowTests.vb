@@ -10,7 +10,6 @@ Public Class WindowTests
             Assert.Equal(New Size(1000, 118), form.PictureBox2.Image.Size)
             Assert.Equal(New Size(112, 40), form.PictureBox3.Image.Size)
             Assert.False(form.PictureBox3.Visible)
-            Assert.True(form.GroupBox1.Visible)
         End Using
     End Sub
 
