@@ -4,11 +4,11 @@
 ' property names and each further line one instance. Only what Form1 calls is here.
 
 Public Enum ImpersonationLevel
-    Impersonate = 3
+    Impersonate
 End Enum
 
 Public Enum AuthenticationLevel
-    PacketPrivacy = 6
+    PacketPrivacy
 End Enum
 
 Public Class ConnectionOptions
