@@ -91,6 +91,10 @@ Public Class Form1
             ' queue empty lists nothing and totals 0.
             searchprocedure = New ManagementObjectSearcher(ManagementScope.Path.ToString(), "Select queuename , NumberOfMessages  From ExchangeQueue where NumberOfMessages > 0")
 
+            ' Both cleared first: a failed query then lists nothing, not the previous server's
+            ' queues.
+            exchangestatus = Nothing
+            exchangemailQueue = Nothing
             exchangestatus = searchprocedure.Get()
 
             PAListBox.Items.Clear()
@@ -139,6 +143,8 @@ Public Class Form1
 
             searchprocedure = New ManagementObjectSearcher(ManagementScope.Path.ToString(), "Select queuename , NumberOfMessages  From ExchangeQueue where NumberOfMessages > 0")
 
+            exchangestatus = Nothing
+            exchangemailQueue = Nothing
             exchangestatus = searchprocedure.Get()
 
             RCListBox.Items.Clear()
@@ -178,6 +184,8 @@ Public Class Form1
 
             searchprocedure = New ManagementObjectSearcher(ManagementScope.Path.ToString(), "Select queuename , NumberOfMessages  From ExchangeQueue where NumberOfMessages > 0")
 
+            exchangestatus = Nothing
+            exchangemailQueue = Nothing
             exchangestatus = searchprocedure.Get()
 
             TNListBox.Items.Clear()
@@ -217,6 +225,8 @@ Public Class Form1
 
             searchprocedure = New ManagementObjectSearcher(ManagementScope.Path.ToString(), "Select queuename , NumberOfMessages  From ExchangeQueue where NumberOfMessages > 0")
 
+            exchangestatus = Nothing
+            exchangemailQueue = Nothing
             exchangestatus = searchprocedure.Get()
 
             MDListBox.Items.Clear()
@@ -257,6 +267,8 @@ Public Class Form1
 
             searchprocedure = New ManagementObjectSearcher(ManagementScope.Path.ToString(), "Select queuename , NumberOfMessages  From ExchangeQueue where NumberOfMessages > 0")
 
+            exchangestatus = Nothing
+            exchangemailQueue = Nothing
             exchangestatus = searchprocedure.Get()
 
             extra1ListBox1.Items.Clear()
@@ -297,6 +309,8 @@ Public Class Form1
 
             searchprocedure = New ManagementObjectSearcher(ManagementScope.Path.ToString(), "Select queuename , NumberOfMessages  From ExchangeQueue where NumberOfMessages > 0")
 
+            exchangestatus = Nothing
+            exchangemailQueue = Nothing
             exchangestatus = searchprocedure.Get()
 
             extra2ListBox2.Items.Clear()

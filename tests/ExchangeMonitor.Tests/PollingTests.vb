@@ -34,12 +34,17 @@ Public Class PollingTests
             form.PAactive.Checked = True
             form.servername2.Text = "mail2"
             form.RCActive.Checked = True
+            form.servername3.Text = "gone"
+            form.TNActive.Checked = True
             Tick(form)
             Assert.Empty(Rows(form.PAListBox))
             Assert.Equal("0", form.PALabel.Text)
             Assert.Equal(Color.Red, form.PALabel.ForeColor)
             Assert.Equal({"inbound", "7"}, Rows(form.RCListBox))
             Assert.Equal("7", form.RCLabel.Text)
+            ' A later unreachable server shows nothing of the server polled before it.
+            Assert.Empty(Rows(form.TNListBox))
+            Assert.Equal("0", form.TNLabel.Text)
         End Using
     End Sub
 
