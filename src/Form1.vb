@@ -112,7 +112,7 @@ Public Class Form1
 
             Next
             'This code is to provide notificationof X number of emails
-            If totals > PAthreshold.Text Then
+            If IsNumeric(PAthreshold.Text) AndAlso totals > PAthreshold.Text Then
                 ' sendmail takes no arguments and reads the server name and total from these two
                 ' hidden labels, so they must be filled before each call.
                 hiddenval.Text = servername1.Text
@@ -158,7 +158,7 @@ Public Class Form1
             Next
 
             'This code is to provide notificationof X number of emails
-            If totals2 > RCthreshold.Text Then
+            If IsNumeric(RCthreshold.Text) AndAlso totals2 > RCthreshold.Text Then
                 hiddenval.Text = servername2.Text
                 hiddenval2.Text = totals2
                 sendmail()
@@ -198,7 +198,7 @@ Public Class Form1
                 totals3 = totals3 + Convert.ToDecimal(exchangemailQueue.GetPropertyValue("NumberOfMessages"))
             Next
             'This code is to provide notificationof X number of emails
-            If totals3 > TNthreshold.Text Then
+            If IsNumeric(TNthreshold.Text) AndAlso totals3 > TNthreshold.Text Then
                 hiddenval.Text = servername3.Text
                 hiddenval2.Text = totals3
                 sendmail()
@@ -240,7 +240,7 @@ Public Class Form1
             Next
 
             'This code is to provide notificationof X number of emails
-            If totals4 > mdthreshold.Text Then
+            If IsNumeric(mdthreshold.Text) AndAlso totals4 > mdthreshold.Text Then
                 hiddenval.Text = servername4.Text
                 hiddenval2.Text = totals4
 
@@ -282,7 +282,7 @@ Public Class Form1
             Next
 
             'This code is to provide notificationof X number of emails
-            If totals5 > extra1threshold1.Text Then
+            If IsNumeric(extra1threshold1.Text) AndAlso totals5 > extra1threshold1.Text Then
                 hiddenval.Text = servername5.Text
                 hiddenval2.Text = totals5
 
@@ -324,7 +324,7 @@ Public Class Form1
             Next
 
             'This code is to provide notificationof X number of emails
-            If totals6 > extra2threshold2.Text Then
+            If IsNumeric(extra2threshold2.Text) AndAlso totals6 > extra2threshold2.Text Then
                 hiddenval.Text = servername6.Text
                 hiddenval2.Text = totals6
 

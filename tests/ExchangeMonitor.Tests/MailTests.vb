@@ -19,6 +19,10 @@ Public Class MailTests
             form.RCActive.Checked = True
             form.servername3.Text = "edge"
             form.TNActive.Checked = True
+            ' A threshold that is not a number sends nothing.
+            form.servername4.Text = "mid"
+            form.mdthreshold.Text = ""
+            form.MDActive.Checked = True
             Tick(form)
             ' The sends are over when the tick returns; the server may still be storing them.
             Threading.Thread.Sleep(500)
