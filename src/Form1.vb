@@ -433,6 +433,7 @@ Public Class Form1
             If servername6.Text <> "" Then
                 extra2CheckBox2.Checked = True
             End If
+            objReader.Close()
         End If
 
     End Sub
