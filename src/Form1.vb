@@ -347,8 +347,9 @@ Public Class Form1
 
 
     Private Sub start_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles start.Click
-        ' Minutes to milliseconds: "5" gives 300000.
-        Timer1.Interval = CDbl(TextBox1.Text) * 60000
+        ' Minutes to milliseconds: "5" gives 300000. A box that holds no number above 0 gives the
+        ' one-minute floor.
+        If IsNumeric(TextBox1.Text) AndAlso CDbl(TextBox1.Text) > 0 Then Timer1.Interval = CDbl(TextBox1.Text) * 60000 Else Timer1.Interval = 60000
 
         ' Intervals under one minute are raised to one; "0.5" gives 30000, which becomes 60000.
         If Timer1.Interval < 60000 Then

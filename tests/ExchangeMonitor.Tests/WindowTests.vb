@@ -36,6 +36,18 @@ Public Class WindowTests
             form.start.PerformClick()
             Assert.Equal(60000, form.Timer1.Interval)
             form.pause.PerformClick()
+
+            ' So are a blank box and 0.
+            For Each interval As String In {"", "0"}
+                form.TextBox1.Text = "5"
+                form.start.PerformClick()
+                form.pause.PerformClick()
+                form.TextBox1.Text = interval
+                form.start.PerformClick()
+                Assert.Equal(60000, form.Timer1.Interval)
+                Assert.True(form.Timer1.Enabled)
+                form.pause.PerformClick()
+            Next
         End Using
     End Sub
 End Class
