@@ -73,7 +73,6 @@ Public Class Form1
             .Authentication = System.Management.AuthenticationLevel.PacketPrivacy
         End With        ' set the impersonation and authentication levels
 
-        Dim counter As Integer
         Dim ManagementScope As ManagementScope
         Dim exchangemailQueue As ManagementObject
         Dim searchprocedure As ManagementObjectSearcher
