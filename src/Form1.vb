@@ -75,8 +75,8 @@ Public Class Form1
 
         Dim ManagementScope As ManagementScope
         Dim exchangemailQueue As ManagementObject
-        Dim searchprocedure As ManagementObjectSearcher
-        Dim exchangestatus As ManagementObjectCollection
+        Dim searcher As ManagementObjectSearcher
+        Dim exchangemailQueues As ManagementObjectCollection
         Dim servername As String
 
 
@@ -88,20 +88,20 @@ Public Class Form1
 
             ' Queues holding no messages are filtered out by the query, so a server with every
             ' queue empty lists nothing and totals 0.
-            searchprocedure = New ManagementObjectSearcher(ManagementScope.Path.ToString(), "Select queuename , NumberOfMessages  From ExchangeQueue where NumberOfMessages > 0")
+            searcher = New ManagementObjectSearcher(ManagementScope.Path.ToString(), "Select queuename , NumberOfMessages  From ExchangeQueue where NumberOfMessages > 0")
 
             ' Both cleared first: a failed query then lists nothing, not the previous server's
             ' queues.
-            exchangestatus = Nothing
+            exchangemailQueues = Nothing
             exchangemailQueue = Nothing
-            exchangestatus = searchprocedure.Get()
+            exchangemailQueues = searcher.Get()
 
             PAListBox.Items.Clear()
             ' Late-bound under Option Strict Off; Convert.ToDecimal makes the running sum a
             ' Decimal.
             Dim totals As Object
             totals = 0
-            For Each exchangemailQueue In exchangestatus
+            For Each exchangemailQueue In exchangemailQueues
 
                 ' Each queue adds two list rows, its name followed by its message count.
                 PAListBox.Items.Add(exchangemailQueue.GetPropertyValue("queuename"))
@@ -140,17 +140,17 @@ Public Class Form1
             ManagementScope = New ManagementScope("\\" & servername & "\root\cimv2\applications\exchange", options)
             ManagementScope.Connect()
 
-            searchprocedure = New ManagementObjectSearcher(ManagementScope.Path.ToString(), "Select queuename , NumberOfMessages  From ExchangeQueue where NumberOfMessages > 0")
+            searcher = New ManagementObjectSearcher(ManagementScope.Path.ToString(), "Select queuename , NumberOfMessages  From ExchangeQueue where NumberOfMessages > 0")
 
-            exchangestatus = Nothing
+            exchangemailQueues = Nothing
             exchangemailQueue = Nothing
-            exchangestatus = searchprocedure.Get()
+            exchangemailQueues = searcher.Get()
 
             RCListBox.Items.Clear()
             Dim totals2 As Object
 
             totals2 = 0
-            For Each exchangemailQueue In exchangestatus
+            For Each exchangemailQueue In exchangemailQueues
                 RCListBox.Items.Add(exchangemailQueue.GetPropertyValue("queuename"))
                 RCListBox.Items.Add(exchangemailQueue.GetPropertyValue("NumberOfMessages"))
                 totals2 = totals2 + Convert.ToDecimal(exchangemailQueue.GetPropertyValue("NumberOfMessages"))
@@ -181,17 +181,17 @@ Public Class Form1
             ManagementScope = New ManagementScope("\\" & servername & "\root\cimv2\applications\exchange", options)
             ManagementScope.Connect()
 
-            searchprocedure = New ManagementObjectSearcher(ManagementScope.Path.ToString(), "Select queuename , NumberOfMessages  From ExchangeQueue where NumberOfMessages > 0")
+            searcher = New ManagementObjectSearcher(ManagementScope.Path.ToString(), "Select queuename , NumberOfMessages  From ExchangeQueue where NumberOfMessages > 0")
 
-            exchangestatus = Nothing
+            exchangemailQueues = Nothing
             exchangemailQueue = Nothing
-            exchangestatus = searchprocedure.Get()
+            exchangemailQueues = searcher.Get()
 
             TNListBox.Items.Clear()
             Dim totals3 As Object
 
             totals3 = 0
-            For Each exchangemailQueue In exchangestatus
+            For Each exchangemailQueue In exchangemailQueues
                 TNListBox.Items.Add(exchangemailQueue.GetPropertyValue("queuename"))
                 TNListBox.Items.Add(exchangemailQueue.GetPropertyValue("NumberOfMessages"))
                 totals3 = totals3 + Convert.ToDecimal(exchangemailQueue.GetPropertyValue("NumberOfMessages"))
@@ -222,17 +222,17 @@ Public Class Form1
             ManagementScope = New ManagementScope("\\" & servername & "\root\cimv2\applications\exchange", options)
             ManagementScope.Connect()
 
-            searchprocedure = New ManagementObjectSearcher(ManagementScope.Path.ToString(), "Select queuename , NumberOfMessages  From ExchangeQueue where NumberOfMessages > 0")
+            searcher = New ManagementObjectSearcher(ManagementScope.Path.ToString(), "Select queuename , NumberOfMessages  From ExchangeQueue where NumberOfMessages > 0")
 
-            exchangestatus = Nothing
+            exchangemailQueues = Nothing
             exchangemailQueue = Nothing
-            exchangestatus = searchprocedure.Get()
+            exchangemailQueues = searcher.Get()
 
             MDListBox.Items.Clear()
             Dim totals4 As Object
 
             totals4 = 0
-            For Each exchangemailQueue In exchangestatus
+            For Each exchangemailQueue In exchangemailQueues
                 MDListBox.Items.Add(exchangemailQueue.GetPropertyValue("queuename"))
                 MDListBox.Items.Add(exchangemailQueue.GetPropertyValue("NumberOfMessages"))
                 totals4 = totals4 + Convert.ToDecimal(exchangemailQueue.GetPropertyValue("NumberOfMessages"))
@@ -264,17 +264,17 @@ Public Class Form1
             ManagementScope = New ManagementScope("\\" & servername & "\root\cimv2\applications\exchange", options)
             ManagementScope.Connect()
 
-            searchprocedure = New ManagementObjectSearcher(ManagementScope.Path.ToString(), "Select queuename , NumberOfMessages  From ExchangeQueue where NumberOfMessages > 0")
+            searcher = New ManagementObjectSearcher(ManagementScope.Path.ToString(), "Select queuename , NumberOfMessages  From ExchangeQueue where NumberOfMessages > 0")
 
-            exchangestatus = Nothing
+            exchangemailQueues = Nothing
             exchangemailQueue = Nothing
-            exchangestatus = searchprocedure.Get()
+            exchangemailQueues = searcher.Get()
 
             extra1ListBox1.Items.Clear()
             Dim totals5 As Object
 
             totals5 = 0
-            For Each exchangemailQueue In exchangestatus
+            For Each exchangemailQueue In exchangemailQueues
                 extra1ListBox1.Items.Add(exchangemailQueue.GetPropertyValue("queuename"))
                 extra1ListBox1.Items.Add(exchangemailQueue.GetPropertyValue("NumberOfMessages"))
                 totals5 = totals5 + Convert.ToDecimal(exchangemailQueue.GetPropertyValue("NumberOfMessages"))
@@ -306,17 +306,17 @@ Public Class Form1
             ManagementScope = New ManagementScope("\\" & servername & "\root\cimv2\applications\exchange", options)
             ManagementScope.Connect()
 
-            searchprocedure = New ManagementObjectSearcher(ManagementScope.Path.ToString(), "Select queuename , NumberOfMessages  From ExchangeQueue where NumberOfMessages > 0")
+            searcher = New ManagementObjectSearcher(ManagementScope.Path.ToString(), "Select queuename , NumberOfMessages  From ExchangeQueue where NumberOfMessages > 0")
 
-            exchangestatus = Nothing
+            exchangemailQueues = Nothing
             exchangemailQueue = Nothing
-            exchangestatus = searchprocedure.Get()
+            exchangemailQueues = searcher.Get()
 
             extra2ListBox2.Items.Clear()
             Dim totals6 As Object
 
             totals6 = 0
-            For Each exchangemailQueue In exchangestatus
+            For Each exchangemailQueue In exchangemailQueues
                 extra2ListBox2.Items.Add(exchangemailQueue.GetPropertyValue("queuename"))
                 extra2ListBox2.Items.Add(exchangemailQueue.GetPropertyValue("NumberOfMessages"))
                 totals6 = totals6 + Convert.ToDecimal(exchangemailQueue.GetPropertyValue("NumberOfMessages"))
